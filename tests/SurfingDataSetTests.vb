@@ -82,7 +82,7 @@ Public Class SurfingDataSetTests
             New SurfingDataSet.SurfingRowChangeEventHandler(
                 Sub(sender, e)
                     Assert.Same(table, sender)
-                    If target IsNot Nothing Then Assert.Same(target, e.Row)
+                    Assert.Same(target, e.Row)
                     seen.Add(name & " " & e.Action.ToString())
                 End Sub)
         AddHandler table.SurfingRowChanging, record("Changing")
